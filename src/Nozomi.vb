@@ -107,7 +107,7 @@ Module Nozomi
         ' Points are reset here, so HiScore compares single five-stage rounds.
         Points = 0
         For Ct = 1 To 5
-            Form1.Text = "NOZOMI -Stage" & Ct & "-" : Form1.Show()
+            TrainWindow.Text = "NOZOMI -Stage" & Ct & "-" : TrainWindow.Show()
             DispWindow()
             InputWords()
         Next
