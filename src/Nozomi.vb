@@ -107,7 +107,9 @@ Module Nozomi
         ' Points are reset here, so HiScore compares single five-stage rounds.
         Points = 0
         For Ct = 1 To 5
-            TrainWindow.Text = "NOZOMI -Stage" & Ct & "-" : TrainWindow.Show()
+            ' Speeds index TrainName: the player's train moves (1 to 6), the board's may stand (0 to 6).
+            MySpeed = Int([Rnd] * 6) + 1 : BoardSpeed = Int([Rnd] * 7)
+            TrainWindow.Text = "NOZOMI -Stage" & Ct & "- " & TrainName(MySpeed) & " ⇔ " & TrainName(BoardSpeed) : TrainWindow.Show()
             DispWindow()
             InputWords()
         Next

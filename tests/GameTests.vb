@@ -11,12 +11,13 @@ Public Class GameTests
 
     ' Types the keys into IWForm each time it becomes active, as a player would.
     Private Shared Sub TypeWhenAsked(ByVal keys As Func(Of String))
+        Forms.IWForm = Nothing ' a new dialog, without an earlier test's typing
         AddHandler Forms.IWForm.Activated, Sub() SendKeys.Send(keys())
     End Sub
 
     <Fact>
     Public Sub AnswerIsJudgedAndScored()
-        BoardString = "QRS" : MySpeed = 2 : BoardSpeed = 3 : Points = 5
+        BoardString = "QRS" : KaitouString = "" : MySpeed = 2 : BoardSpeed = 3 : Points = 5
         TypeWhenAsked(Function() If(KaitouString = "QRS", "xyz", "q1Rs"))
         InputWords()
         Assert.Equal("QRS", KaitouString)
@@ -29,6 +30,25 @@ Public Class GameTests
         Assert.Equal("×", Forms.TrainWindow.lblMaruBatu.Text)
         Assert.Equal(13, Points)
         Assert.Equal("得点:0点" & vbCrLf & "合計:13点", Forms.TrainWindow.lblPoints.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RoundOfFiveStagesScoresByTheTrains()
+        Dim stages As New List(Of Tuple(Of Integer, Integer, String, String))
+        Init()
+        TypeWhenAsked(Function()
+                          stages.Add(Tuple.Create(MySpeed, BoardSpeed, Forms.TrainWindow.Text, BoardString))
+                          Return BoardString
+                      End Function)
+        Game()
+        Assert.Equal(5, stages.Count)
+        For Each stage In stages
+            Assert.InRange(stage.Item1, 1, 6)
+            Assert.InRange(stage.Item2, 0, 6)
+            Assert.Contains(TrainName(stage.Item1) & " ⇔ " & TrainName(stage.Item2), stage.Item3)
+            Assert.Matches("^[A-Z]{3}$", stage.Item4)
+        Next
+        Assert.Equal(stages.Sum(Function(stage) stage.Item1 * (stage.Item2 + 1)), Points)
     End Sub
 
     <Fact>
