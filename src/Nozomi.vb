@@ -1,4 +1,3 @@
-Imports System.Math
 Imports System.Threading
 Module Nozomi
     Public NextStep As Boolean '次の画面へ
@@ -42,11 +41,11 @@ Module Nozomi
         mSp = TrainWindow.Width / (30 / (MySpeed + BoardSpeed))
         TrainWindow.lblMaruBatu.Visible = False
         TrainWindow.lblPoints.Visible = False
-        If [Rnd] < 0.5 Then UpDown = True Else UpDown = False
+        If Rnd < 0.5 Then UpDown = True Else UpDown = False
         ' Int(Rnd * 26) is 0 to 25, so each character is an uppercase A to Z.
-        BoardString = Chr(65 + Int([Rnd] * 26)) & _
-                      Chr(65 + Int([Rnd] * 26)) & _
-                      Chr(65 + Int([Rnd] * 26))
+        BoardString = Chr(65 + Int(Rnd * 26)) & _
+                      Chr(65 + Int(Rnd * 26)) & _
+                      Chr(65 + Int(Rnd * 26))
         'ラベル
         TrainWindow.Label1.Top = (TrainWindow.Height - TrainWindow.Label1.Height) \ 3
         TrainWindow.Label1.Left = TrainWindow.Width
@@ -60,7 +59,7 @@ Module Nozomi
         TrainWindow.lbl3210.Visible = False
         ' This is a random pause of 100 to 499 ticks, roughly 1 to 5 seconds, so the board never
         ' appears at a fixed moment.
-        A = Int([Rnd] * 400) + 100
+        A = Int(Rnd * 400) + 100
         Wait(A)
 
         TrainWindow.Label1.Text = BoardString
@@ -108,7 +107,7 @@ Module Nozomi
         Points = 0
         For Ct = 1 To 5
             ' Speeds index TrainName: the player's train moves (1 to 6), the board's may stand (0 to 6).
-            MySpeed = Int([Rnd] * 6) + 1 : BoardSpeed = Int([Rnd] * 7)
+            MySpeed = Int(Rnd * 6) + 1 : BoardSpeed = Int(Rnd * 7)
             TrainWindow.Text = "NOZOMI -Stage" & Ct & "- " & TrainName(MySpeed) & " ⇔ " & TrainName(BoardSpeed) : TrainWindow.Show()
             DispWindow()
             InputWords()
