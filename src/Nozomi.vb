@@ -34,7 +34,6 @@ Module Nozomi
     End Sub
 
     Sub DispWindow()
-        Dim A As Integer
         Dim mSp As Integer
         Dim UpDown As Boolean
         'Windowを表示
@@ -59,8 +58,7 @@ Module Nozomi
         TrainWindow.lbl3210.Visible = False
         ' This is a random pause of 100 to 499 ticks, roughly 1 to 5 seconds, so the board never
         ' appears at a fixed moment.
-        A = Int(Rnd * 400) + 100
-        Wait(A)
+        Wait(Int(Rnd * 400) + 100)
 
         TrainWindow.Label1.Text = BoardString
         If UpDown Then
@@ -107,7 +105,7 @@ Module Nozomi
         Points = 0
         For Ct = 1 To 5
             ' Speeds index TrainName: the player's train moves (1 to 6), the board's may stand (0 to 6).
-            MySpeed = Int(Rnd * 6) + 1 : BoardSpeed = Int(Rnd * 7)
+            MySpeed = Int(Rnd * UBound(TrainName)) + 1 : BoardSpeed = Int(Rnd * TrainName.Length)
             TrainWindow.Text = "NOZOMI -Stage" & Ct & "- " & TrainName(MySpeed) & " ⇔ " & TrainName(BoardSpeed) : TrainWindow.Show()
             DispWindow()
             InputWords()
