@@ -27,7 +27,7 @@ Public Class Title
 
         'カーソル
 
-        For Ct = 1 To 6
+        For Ct = 1 To S1.Length
             Label4.Text = S1.Substring(Ct - 1, 1)
             ' Each letter slides left 20 px per step from x = 350. For the first letter, that
             ' means 350, 330, and so on down to 50.
